@@ -1,8 +1,8 @@
 Public Class frmMath
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' CInt rounds half to even, so 2.5 becomes 2; non-numeric text throws.
-        txtAns.Text = CInt(txtFirst.Text) + CInt(txtSecond.Text)
+        ' CDbl so that + adds rather than joins the two strings; non-numeric text throws.
+        txtAns.Text = CDbl(txtFirst.Text) + CDbl(txtSecond.Text)
 
     End Sub
 
