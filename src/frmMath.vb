@@ -1,22 +1,38 @@
 Public Class frmMath
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' CDbl so that + adds rather than joins the two strings; non-numeric text throws.
-        txtAns.Text = CDbl(txtFirst.Text) + CDbl(txtSecond.Text)
+        ' CDbl so that + adds rather than joins the two strings; empty or non-numeric text asks for numbers.
+        Try
+            txtAns.Text = CDbl(txtFirst.Text) + CDbl(txtSecond.Text)
+        Catch ex As InvalidCastException
+            txtAns.Text = "Enter a number in both boxes."
+        End Try
 
     End Sub
 
     Private Sub btnSubt_Click(sender As Object, e As EventArgs) Handles btnSubt.Click
-        txtAns.Text = txtFirst.Text - txtSecond.Text
+        Try
+            txtAns.Text = txtFirst.Text - txtSecond.Text
+        Catch ex As InvalidCastException
+            txtAns.Text = "Enter a number in both boxes."
+        End Try
     End Sub
 
     Private Sub btnMult_Click(sender As Object, e As EventArgs) Handles btnMult.Click
-        txtAns.Text = txtFirst.Text * txtSecond.Text
+        Try
+            txtAns.Text = txtFirst.Text * txtSecond.Text
+        Catch ex As InvalidCastException
+            txtAns.Text = "Enter a number in both boxes."
+        End Try
     End Sub
 
     Private Sub btnDivide_Click(sender As Object, e As EventArgs) Handles btnDivide.Click
         ' Both strings convert to Double, so dividing by zero shows Infinity rather than throwing.
-        txtAns.Text = txtFirst.Text / txtSecond.Text
+        Try
+            txtAns.Text = txtFirst.Text / txtSecond.Text
+        Catch ex As InvalidCastException
+            txtAns.Text = "Enter a number in both boxes."
+        End Try
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click

@@ -38,8 +38,16 @@ Public Class frmMathTests
     End Sub
 
     <Fact>
-    Public Sub DivideByZeroShowsInfinityAndNonNumericTextThrows()
+    Public Sub DivideByZeroShowsInfinity()
         Assert.Equal("Infinity", Answer("btnDivide", "5", "0"))
-        Assert.Throws(Of InvalidCastException)(Sub() Answer("btnAdd", "abc", "4"))
+    End Sub
+
+    <Theory>
+    <InlineData("btnAdd", "abc", "4")>
+    <InlineData("btnSubt", "", "4")>
+    <InlineData("btnMult", "4", "")>
+    <InlineData("btnDivide", "4", "x")>
+    Public Sub EmptyOrNonNumericTextAsksForNumbers(button As String, first As String, second As String)
+        Assert.Equal("Enter a number in both boxes.", Answer(button, first, second))
     End Sub
 End Class
